@@ -1,0 +1,45 @@
+Public Class CircularFormTests
+    Implements IDisposable
+
+    Private ReadOnly form As New CircularForm()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    Private Sub Mouse(ByVal method As String, ByVal x As Integer, ByVal y As Integer)
+        Raise(form.moveFormLabel, method, New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+    End Sub
+
+    <Fact>
+    Public Sub OpensBorderlessAndRoundOnItsImage()
+        Dim image As Bitmap = CType(form.BackgroundImage, Bitmap)
+        Assert.Equal(FormBorderStyle.None, form.FormBorderStyle)
+        Assert.Equal(Color.White, form.TransparencyKey)
+        Assert.Equal(Color.White.ToArgb(), image.GetPixel(0, 0).ToArgb())
+        Assert.NotEqual(Color.White.ToArgb(), image.GetPixel(image.Width \ 2, image.Height \ 2).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub DraggingTheLabelKeepsTheGrabbedPointUnderTheCursor()
+        Mouse("OnMouseDown", 10, 5)
+        Cursor.Position = New Point(500, 400)
+        Mouse("OnMouseMove", 10, 5)
+        Assert.Equal(New Point(500 - 16 - 10, 400 - 240 - 5), form.Location)
+        Mouse("OnMouseUp", 10, 5)
+        Cursor.Position = New Point(600, 450)
+        Mouse("OnMouseMove", 10, 5)
+        Assert.Equal(New Point(474, 155), form.Location)
+    End Sub
+
+    <Fact>
+    Public Sub CloseClosesTheForm()
+        Raise(form.closeLabel, "OnClick", EventArgs.Empty)
+        Assert.True(form.IsDisposed)
+    End Sub
+
+End Class
