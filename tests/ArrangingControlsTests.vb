@@ -1,15 +1,5 @@
 Public Class ArrangingControlsTests
-    Implements IDisposable
-
-    Private ReadOnly form As New arrangingControlsForm()
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits FormTests(Of arrangingControlsForm)
 
     <Fact>
     Public Sub OpensWithRootsExpandedAndControlsArranged()

@@ -1,15 +1,5 @@
 Public Class CircularFormTests
-    Implements IDisposable
-
-    Private ReadOnly form As New CircularForm()
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.Dispose()
-    End Sub
+    Inherits FormTests(Of CircularForm)
 
     Private Sub Mouse(ByVal method As String, ByVal x As Integer, ByVal y As Integer)
         Raise(form.moveFormLabel, method, New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))

@@ -1,19 +1,9 @@
 Imports System.Drawing.Printing
 
 Public Class CreatingControlsTests
-    Implements IDisposable
+    Inherits FormTests(Of CreatingControlsForm)
 
     Private Const Caption As String = "Lab2 - Creating Windows Applications"
-    Private ReadOnly form As New CreatingControlsForm()
-
-    Public Sub New()
-        form.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        form.systemTrayIcon.Visible = False
-        form.Dispose()
-    End Sub
 
     Private Function DisabledGoItems() As String()
         Return form.menuItemGoTo.MenuItems.Cast(Of MenuItem)().Where(Function(item) Not item.Enabled).Select(Function(item) item.Text).ToArray()

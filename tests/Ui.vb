@@ -37,3 +37,19 @@ Module Ui
     End Sub
 
 End Module
+
+''' <summary>Each test gets a new form, shown as the program shows it, and disposed after it.</summary>
+Public MustInherit Class FormTests(Of T As {Form, New})
+    Implements IDisposable
+
+    Protected ReadOnly form As New T()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+End Class
