@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 Public Class CreatingControlsTests
     Inherits FormTests(Of CreatingControlsForm)
 
