@@ -16,14 +16,16 @@ Public Class CircularFormTests
 
     <Fact>
     Public Sub DraggingTheLabelKeepsTheGrabbedPointUnderTheCursor()
+        ' The label is at (16, 240); the cursor grabs it at (10, 5).
+        Dim dragged As New Point(500 - 16 - 10, 400 - 240 - 5)
         Mouse("OnMouseDown", 10, 5)
         Cursor.Position = New Point(500, 400)
         Mouse("OnMouseMove", 10, 5)
-        Assert.Equal(New Point(500 - 16 - 10, 400 - 240 - 5), form.Location)
+        Assert.Equal(dragged, form.Location)
         Mouse("OnMouseUp", 10, 5)
         Cursor.Position = New Point(600, 450)
         Mouse("OnMouseMove", 10, 5)
-        Assert.Equal(New Point(474, 155), form.Location)
+        Assert.Equal(dragged, form.Location)
     End Sub
 
     <Fact>
