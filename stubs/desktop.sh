@@ -17,8 +17,14 @@ if [ ${#need[@]} -gt 0 ]; then
 fi
 
 grep -q '^FileDevice Yes' /etc/cups/cups-files.conf || echo 'FileDevice Yes' >> /etc/cups/cups-files.conf
-pgrep -x cupsd >/dev/null || cupsd
-for _ in $(seq 50); do lpstat -r 2>/dev/null | grep -q 'is running' && break; sleep 0.2; done
+# Start cupsd unless one answers; pidof, unlike pgrep, passes over an ended cupsd that is left
+# unreaped (as after a session's processes are ended, before CI), and one still shutting down is
+# waited for.
+for _ in $(seq 50); do
+  lpstat -r 2>/dev/null | grep -q 'is running' && break
+  pidof cupsd >/dev/null || cupsd
+  sleep 0.2
+done
 lpadmin -p discard -E -v file:/dev/null
 lpadmin -d discard
 
@@ -30,6 +36,6 @@ cat > /etc/fonts/conf.d/99-microsoft-sans-serif.conf <<'CONF'
 </fontconfig>
 CONF
 
-if [ -n "${DISPLAY:-}" ] && ! pgrep -x trayer >/dev/null; then
+if [ -n "${DISPLAY:-}" ] && ! pidof trayer >/dev/null; then
   trayer --edge top --align right --widthtype request --height 24 >/dev/null 2>&1 &
 fi
